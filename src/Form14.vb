@@ -1,0 +1,118 @@
+Public Class Form14
+
+    ''' <summary>
+    ''' Appends the current ration from Form1 as a new feed row, placed first in the file.
+    ''' </summary>
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        If CheckBox1.Checked Or CheckBox2.Checked Or CheckBox3.Checked Then
+            Dim yeml As String = InputBox("Yem hangi isimle kaydedilsin?", "!!")
+            ' An empty name or a cancelled prompt returns "", which stops here before anything is
+            ' loaded.
+            If yeml = "" Then Exit Sub
+            Dim xmlDoc As XDocument = XDocument.Load(Application.StartupPath + "\yem.xml")
+            Dim xmlDoc1 As XDocument = XDocument.Load(Application.StartupPath + "\yem1.xml")
+            Dim xmlDoc2 As XDocument = XDocument.Load(Application.StartupPath + "\yem2.xml")
+            ' The first "yem" element must exist in each file, or indexing it throws.
+            Dim ifvarmi As Boolean = xmlDoc.Descendants("yem")(0).ToString.Contains("<cell>" + yeml + "</cell>")
+            Dim ifvarmi1 As Boolean = xmlDoc1.Descendants("yem")(0).ToString.Contains("<cell>" + yeml + "</cell>")
+            Dim ifvarmi2 As Boolean = xmlDoc2.Descendants("yem")(0).ToString.Contains("<cell>" + yeml + "</cell>")
+
+            Dim alarak As New Dictionary(Of Integer, String)
+            Dim ismi As String = Form1.Label29.Text
+            Dim deger As String
+            Dim temerde As Decimal = 0
+            Dim nokta As New System.Globalization.CultureInfo("tr-TR", True)
+            ' Keeps two decimals of the percentage as a fraction: 123.456 becomes 12345, then
+            ' 1.2345. If parsing fails, temerde stays 0.
+            Decimal.TryParse(Math.Truncate(CDbl(Form1.Label13.Text) * 100) / 10000, temerde)
+            Dim sutunindex As Integer = 0
+            Dim miktar As Double
+            For Each row As DataGridViewRow In Form1.DataGridView2.Rows
+                miktar = row.Cells(4).Value
+                deger = row.Cells(0).Value
+                sutunindex = isimdensutunbul(deger)
+                ' Keys must be unique. A repeated name, or two names not in the list (both -1),
+                ' makes Add throw.
+                alarak.Add(sutunindex, CStr(miktar))
+            Next
+            Dim alarak1 As Dictionary(Of Integer, String)
+            ' Cells have to follow column order, so entries are sorted by the column key.
+            alarak1 = alarak.OrderBy(Function(entry) entry.Key).ToDictionary(Function(pair) pair.Key, Function(pair) pair.Value)
+            Dim xobje As New XElement("row")
+            Dim xcell As XElement
+            Dim xcellbir As New XElement("cell", yeml)
+            Dim xcellsifir As New XElement("cell", "0")
+            Dim xcell15 As New XElement("cell", "15")
+            Dim xcellsifir2 As New XElement("cell", "0")
+            Dim xcella As New XElement("cell", temerde.ToString("N2", nokta))
+            xobje.Add(xcellbir)
+            xobje.Add(xcellsifir)
+            xobje.Add(xcell15)
+            xobje.Add(xcellsifir2)
+            xobje.Add(xcella)
+            For Each item As KeyValuePair(Of Integer, String) In alarak1
+                ' Names not found in the list (-1) get no cell.
+                If item.Key >= 0 Then
+                    xcell = New XElement("cell", item.Value)
+                    xobje.Add(xcell)
+                End If
+                ' Extra cells after columns 12, 27 and 33 fill the fixed slots so the following
+                ' values land in the right positions.
+                If item.Key = 12 Then
+                    xcell = New XElement("cell", ismi)
+                    xobje.Add(xcell)
+                End If
+                If item.Key = 27 Then
+                    xcell = New XElement("cell", "Seçtiklerim")
+                    xobje.Add(xcell)
+                    xcell = New XElement("cell", "Kesif")
+                    xobje.Add(xcell)
+                End If
+                If item.Key = 33 Then
+                    xcell = New XElement("cell", "")
+                    xobje.Add(xcell)
+                End If
+            Next
+            ' LINQ to XML copies an element that already has a parent, so each document gets its
+            ' own row.
+            xmlDoc.Descendants("yem")(0).AddFirst(xobje)
+            xmlDoc1.Descendants("yem")(0).AddFirst(xobje)
+            xmlDoc2.Descendants("yem")(0).AddFirst(xobje)
+            If CheckBox1.Checked Then
+                xmlDoc.Save(Application.StartupPath + "\yem.xml")
+            ElseIf CheckBox2.Checked Then
+                xmlDoc1.Save(Application.StartupPath + "\yem1.xml")
+            ElseIf CheckBox3.Checked Then
+                xmlDoc2.Save(Application.StartupPath + "\yem2.xml")
+            End If
+            MsgBox("Veritabanlarına kaydedildi", MsgBoxStyle.Information, "ZenneDor Mix")
+            Close()
+        Else
+            MsgBox("Lütfen seçim yapınız", MsgBoxStyle.Information, "ZenneDor Mix")
+            Exit Sub
+        End If
+
+    End Sub
+
+
+    Private Function isimdensutunbul(ByVal isim As String) As Integer
+        Dim deger As Integer = 0
+        ' The result is the 1-based position of the name in stringarray; for example, "UFL" gives
+        ' 11.
+        Dim sutunarray() As Integer = {1, 2, 3, 4, 5, 6, 7, 8, 9, 10, 11, 12, 13, 14, 15, 16, 17, 18, 19, 20, 21, 22, 23, 24, 25, 26, 27, 28, 29, 30, 31, 32, 33, 34, 35, 36, 37, 38, 39, 40, 41, 42, 43}
+        Dim stringarray() As String = {"Hammadde Adı", "En az", "En çok", "ver mik", "fiyat", "Kuru Madde", "Ham Protein", "PDIN", "PDIE", "PDIA", "UFL", "UFV", "RSD", "Şeker", "Ham Yağ", "Ham Selüloz", "NDF", "ADF", "ADL", "Ham Kül", "Kalsiyum", "Fosfor", "Magnezyum", "Potasyum", "Sodyum", "Klor", "Sülfür", "Seçtiklerim", "Mahiyet", "Nişasta", "LysDi", "MetDi", "NFC", "Hammaddeno", "Hızlı Nişasta", "Yavaş Nişasta", "Bypass Nişasta", "Hızlı Karbonhidrat", "Yavaş Karbonhidrat", "Selüloz İndex", "Hızlı Protein", "Yavaş Protein", "A"}
+        For Each arraydizi As String In stringarray
+            ' Matching ignores case.
+            If arraydizi.ToUpper = isim.ToUpper Then
+                deger = sutunarray(Array.IndexOf(stringarray, arraydizi))
+                Return deger
+            End If
+        Next
+        Return -1
+    End Function
+    Private Sub Form14_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+    End Sub
+
+
+End Class
