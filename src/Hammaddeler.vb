@@ -156,6 +156,26 @@ Partial Public Class Hammaddeler
         DataGridView1.Columns(13).Visible = True
         DataGridView1.Columns(14).Visible = False
     End Sub
+    Private Sub renklendir()
+        ' Rows added later alternate by index; the visible rows are then striped by their place on
+        ' screen, so rows hidden by the filter leave no gap in the stripes.
+        DataGridView1.AlternatingRowsDefaultCellStyle.BackColor = Color.Lavender
+        Dim sira As Integer = 0
+        For Each dgrow As DataGridViewRow In DataGridView1.Rows
+            If dgrow.Visible Then
+                dgrow.DefaultCellStyle.BackColor = If(sira Mod 2 = 0, Color.White, Color.Lavender)
+                sira += 1
+            End If
+        Next
+    End Sub
+    Private Sub sec_checkbox()
+        ' Ticks Seç for every feed that the ration in Form1 already holds.
+        For Each dgrow As DataGridViewRow In DataGridView1.Rows
+            For Each rasyon As DataGridViewRow In Form1.DataGridView1.Rows
+                If Not rasyon.IsNewRow AndAlso dgrow.Cells(1).Value = rasyon.Cells(0).Value Then dgrow.Cells(0).Value = True
+            Next
+        Next
+    End Sub
     Private Sub TextBox1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
         ' The "HEPSİ" entry skips the column 28 test and filters by name only.
         If (ComboBox1.Text = "HEPSİ") Then
