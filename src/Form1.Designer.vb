@@ -26,6 +26,7 @@ Partial Class Form1
         Me.HammaddelerToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SağmalDönemToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.BesiToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.KuruDönemToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.DiğerYemlerToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.KesifYemBilgileriToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.YemOlarakKaydetToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -59,7 +60,7 @@ Partial Class Form1
         '
         'HammaddelerToolStripMenuItem
         '
-        Me.HammaddelerToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SağmalDönemToolStripMenuItem, Me.BesiToolStripMenuItem, Me.DiğerYemlerToolStripMenuItem})
+        Me.HammaddelerToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SağmalDönemToolStripMenuItem, Me.BesiToolStripMenuItem, Me.KuruDönemToolStripMenuItem, Me.DiğerYemlerToolStripMenuItem})
         Me.HammaddelerToolStripMenuItem.Name = "HammaddelerToolStripMenuItem"
         Me.HammaddelerToolStripMenuItem.Size = New System.Drawing.Size(91, 20)
         Me.HammaddelerToolStripMenuItem.Text = "Hammaddeler"
@@ -75,6 +76,12 @@ Partial Class Form1
         Me.BesiToolStripMenuItem.Name = "BesiToolStripMenuItem"
         Me.BesiToolStripMenuItem.Size = New System.Drawing.Size(150, 22)
         Me.BesiToolStripMenuItem.Text = "Besi"
+        '
+        'KuruDönemToolStripMenuItem
+        '
+        Me.KuruDönemToolStripMenuItem.Name = "KuruDönemToolStripMenuItem"
+        Me.KuruDönemToolStripMenuItem.Size = New System.Drawing.Size(150, 22)
+        Me.KuruDönemToolStripMenuItem.Text = "Kuru Dönem"
         '
         'DiğerYemlerToolStripMenuItem
         '
@@ -232,6 +239,7 @@ Partial Class Form1
     Friend WithEvents HammaddelerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SağmalDönemToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents BesiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents KuruDönemToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DiğerYemlerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents KesifYemBilgileriToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents YemOlarakKaydetToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -10,11 +10,12 @@ Public Class Form1
         Next
     End Sub
 
-    Private Sub Tablo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SağmalDönemToolStripMenuItem.Click, BesiToolStripMenuItem.Click, DiğerYemlerToolStripMenuItem.Click
+    Private Sub Tablo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SağmalDönemToolStripMenuItem.Click, BesiToolStripMenuItem.Click, KuruDönemToolStripMenuItem.Click, DiğerYemlerToolStripMenuItem.Click
         Dim tablo As New Hammaddeler
         tablo.sutungizle()
         If sender Is SağmalDönemToolStripMenuItem Then tablo.ver_getr()
         If sender Is BesiToolStripMenuItem Then tablo.ver_getr1()
+        If sender Is KuruDönemToolStripMenuItem Then tablo.ver_getr2()
         If sender Is DiğerYemlerToolStripMenuItem Then tablo.ver_getr3()
         tablo.Show()
     End Sub

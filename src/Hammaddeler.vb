@@ -5,6 +5,8 @@ Partial Public Class Hammaddeler
 
     Public liste As XDocument
     Dim hmadde As Hammadde
+    ' The file the open table was loaded from, which Button4 writes back.
+    Dim adres As String
 
     Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
     Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
@@ -21,6 +23,7 @@ Partial Public Class Hammaddeler
         ' Rows are appended without clearing the grid, so loading again adds the table a second
         ' time. A missing file throws.
         liste = XDocument.Load(Application.StartupPath & "\yem3.xml")
+        adres = "yem3.xml"
         Dim proCount As Integer
         Dim rowC = From c In liste.Descendants("yem").Elements("row")
         ' The buffer is shared by all rows and never cleared. A row with fewer than 53 cells keeps
@@ -58,6 +61,34 @@ Partial Public Class Hammaddeler
         DataGridView1.RowHeadersVisible = False
         renklendir()
         liste = XDocument.Load(Application.StartupPath & "\yem1.xml")
+        adres = "yem1.xml"
+        Dim proCount As Integer
+        Dim rowC = From c In liste.Descendants("yem").Elements("row")
+        Dim dizi(52) As String
+
+        For Each c In rowC
+
+            proCount = 0
+            For Each cell In c.Elements
+                If IsNumeric(cell.Value) Then
+                    dizi(proCount) = Math.Truncate(CDbl(cell.Value) * 100) / 100
+                Else
+                    dizi(proCount) = cell.Value
+                End If
+                proCount += 1
+            Next
+            DataGridView1.Rows.Add(False, dizi(0), dizi(1), dizi(2), dizi(3), dizi(4), dizi(5), dizi(6), dizi(7), dizi(8), dizi(9), dizi(10), dizi(11), dizi(12), dizi(13), dizi(14), dizi(15), dizi(16), dizi(17), dizi(18), dizi(19), dizi(20), dizi(21), dizi(22), dizi(23), dizi(24), dizi(25), dizi(26), dizi(27), dizi(28), dizi(29), dizi(30), dizi(31), dizi(32), dizi(33), dizi(34), dizi(35), dizi(36), dizi(37), dizi(38), dizi(39), dizi(40), dizi(41), dizi(42), dizi(43), dizi(44), dizi(45), dizi(46), dizi(47), dizi(48), dizi(49), dizi(50), dizi(51), dizi(52))
+        Next
+        DataGridView1.AllowUserToAddRows = False
+
+        If Form1.DataGridView1.RowCount > 0 Then sec_checkbox()
+
+    End Sub
+    Sub ver_getr2()
+        DataGridView1.RowHeadersVisible = False
+        renklendir()
+        liste = XDocument.Load(Application.StartupPath & "\yem2.xml")
+        adres = "yem2.xml"
         Dim proCount As Integer
         Dim rowC = From c In liste.Descendants("yem").Elements("row")
         Dim dizi(52) As String
@@ -86,6 +117,7 @@ Partial Public Class Hammaddeler
         DataGridView1.RowHeadersVisible = False
         renklendir()
         liste = XDocument.Load(Application.StartupPath & "\yem.xml")
+        adres = "yem.xml"
         Dim proCount As Integer
         Dim rowC = From c In liste.Descendants("yem").Elements("row")
         Dim dizi(52) As String
@@ -109,6 +141,44 @@ Partial Public Class Hammaddeler
 
     End Sub
 
+
+    Private Sub Hammaddeler_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' The filter starts on every class.
+        ComboBox1.Items.Add("HEPSİ")
+        For Each sinif As Object In Column23.Items
+            ComboBox1.Items.Add(sinif)
+        Next
+        ComboBox1.SelectedItem = "HEPSİ"
+        ' Hesapla reads rows 0 to 7 and writes rows 8 to 12.
+        For Each baslik As String In {"Kuru Madde", "Ham Protein", "Ham Selüloz", "Ham Yağ", "Ham Kül", "NDF", "ADF", "Nişasta", "PDIN", "PDIE", "PDIA", "UFL", "UFV"}
+            DataGridView4.Rows(DataGridView4.Rows.Add()).HeaderCell.Value = baslik
+        Next
+    End Sub
+
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        If adres = "yem.xml" Then hmkaydet(adres)
+        If adres = "yem1.xml" Then hmkaydet1(adres)
+        If adres = "yem2.xml" Then hmkaydet2(adres)
+        If adres = "yem3.xml" Then hmkaydet3(adres)
+    End Sub
+
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        Form13.Show()
+    End Sub
+
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+        datagridviewtemizle()
+        hmadde.sinif = ComboBox2.Text
+        hmadde.mahiyeti = ComboBox3.Text
+        hmadde.yeni1 = ComboBox4.Text
+        ' Hesapla's results, where it has filled them.
+        If DataGridView4.Rows(8).Cells(0).Value IsNot Nothing Then hmadde.pdin = DataGridView4.Rows(8).Cells(0).Value
+        If DataGridView4.Rows(9).Cells(0).Value IsNot Nothing Then hmadde.pdie = DataGridView4.Rows(9).Cells(0).Value
+        If DataGridView4.Rows(10).Cells(0).Value IsNot Nothing Then hmadde.pdia = DataGridView4.Rows(10).Cells(0).Value
+        If DataGridView4.Rows(11).Cells(0).Value IsNot Nothing Then hmadde.ufl = DataGridView4.Rows(11).Cells(0).Value
+        If DataGridView4.Rows(12).Cells(0).Value IsNot Nothing Then hmadde.ufv = DataGridView4.Rows(12).Cells(0).Value
+        DataGridView1.Rows.Add(hmadde.sec, hmadde.hammaddeadı, hmadde.enaz, hmadde.encok, hmadde.vermix, hmadde.fiyat, hmadde.km, hmadde.hp, hmadde.pdin, hmadde.pdie, hmadde.pdia, hmadde.ufl, hmadde.ufv, hmadde.rsd, hmadde.uel, hmadde.hy, hmadde.hs, hmadde.ndf, hmadde.adf, hmadde.lignin, hmadde.hk, hmadde.caaps, hmadde.paaps, hmadde.mg, hmadde.k, hmadde.na, hmadde.cl, hmadde.s, hmadde.sinif, hmadde.mahiyeti, hmadde.nisasta, hmadde.lydpdie, hmadde.metpdie, hmadde.nfc, hmadde.yeni1, hmadde.yeni2, hmadde.yeni3, hmadde.yeni4, hmadde.yeni5, hmadde.yeni6, hmadde.yeni7, hmadde.yeni8, hmadde.yeni9)
+    End Sub
 
     Private Sub ToolStripButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Me.Close()
@@ -321,6 +391,33 @@ Partial Public Class Hammaddeler
             System.IO.File.Move(Application.StartupPath & "\yem1.xml", Application.StartupPath & "\product1.xml")
         End If
         Dim yaz As XmlTextWriter = New XmlTextWriter(Application.StartupPath & "\yem1.xml", System.Text.Encoding.UTF8)
+        yaz.WriteStartDocument(True)
+        yaz.Formatting = Formatting.Indented
+        yaz.Indentation = 2
+        yaz.WriteStartElement("yem")
+        For Each row As DataGridViewRow In DataGridView1.Rows
+            yaz.WriteStartElement("row")
+            For Each cell As DataGridViewCell In row.Cells
+                If cell.ColumnIndex > 0 Then
+                    yaz.WriteStartElement("cell")
+                    yaz.WriteString(cell.Value)
+                    yaz.WriteEndElement()
+                End If
+            Next
+            yaz.WriteEndElement()
+        Next
+        yaz.WriteEndElement()
+        yaz.WriteEndDocument()
+        yaz.Close()
+    End Sub
+    Private Sub hmkaydet(ByVal adres As String)
+        If System.IO.File.Exists(Application.StartupPath & "\product1.xml") = True Then
+            System.IO.File.Delete(Application.StartupPath & "\product1.xml")
+        End If
+        If System.IO.File.Exists(Application.StartupPath & "\yem.xml") = True Then
+            System.IO.File.Move(Application.StartupPath & "\yem.xml", Application.StartupPath & "\product1.xml")
+        End If
+        Dim yaz As XmlTextWriter = New XmlTextWriter(Application.StartupPath & "\yem.xml", System.Text.Encoding.UTF8)
         yaz.WriteStartDocument(True)
         yaz.Formatting = Formatting.Indented
         yaz.Indentation = 2

@@ -37,7 +37,7 @@ Module Yardimci
             For i As Integer = 1 To 44
                 Dim deger As String = (i + 0.5).ToString()
                 If i = 1 Then deger = isim
-                If i = 28 Then deger = If(isim = "Tuz", "Vit ve Min Kaynakları", "Enerji Kaynakları")
+                If i = 28 Then deger = If(isim Like "*Tuz*", "Vit ve Min Kaynakları", "Enerji Kaynakları")
                 If i = 29 Then deger = "Kesif"
                 If i = 34 Then deger = "38"
                 satir.Add(New XElement("cell", deger))
