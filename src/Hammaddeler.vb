@@ -44,9 +44,10 @@ Partial Public Class Hammaddeler
                 End If
                 proCount += 1
             Next
-            ' Column 0 is the selection checkbox, so dizi(0) lands in column 1. The grid needs at
-            ' least 54 columns.
-            DataGridView1.Rows.Add(False, dizi(0), dizi(1), dizi(2), dizi(3), dizi(4), dizi(5), dizi(6), dizi(7), dizi(8), dizi(9), dizi(10), dizi(11), dizi(12), dizi(13), dizi(14), dizi(15), dizi(16), dizi(17), dizi(18), dizi(19), dizi(20), dizi(21), dizi(22), dizi(23), dizi(24), dizi(25), dizi(26), dizi(27), dizi(28), dizi(29), dizi(30), dizi(31), dizi(32), dizi(33), dizi(34), dizi(35), dizi(36), dizi(37), dizi(38), dizi(39), dizi(40), dizi(41), dizi(42), dizi(43), dizi(44), dizi(45), dizi(46), dizi(47), dizi(48), dizi(49), dizi(50), dizi(51), dizi(52))
+            ' Column 0 is the selection checkbox, so dizi(0) lands in column 1. Only the grid's 45
+            ' columns get a value: Mono makes a cell for each value past them and throws once one
+            ' is not empty.
+            DataGridView1.Rows.Add(False, dizi(0), dizi(1), dizi(2), dizi(3), dizi(4), dizi(5), dizi(6), dizi(7), dizi(8), dizi(9), dizi(10), dizi(11), dizi(12), dizi(13), dizi(14), dizi(15), dizi(16), dizi(17), dizi(18), dizi(19), dizi(20), dizi(21), dizi(22), dizi(23), dizi(24), dizi(25), dizi(26), dizi(27), dizi(28), dizi(29), dizi(30), dizi(31), dizi(32), dizi(33), dizi(34), dizi(35), dizi(36), dizi(37), dizi(38), dizi(39), dizi(40), dizi(41), dizi(42), dizi(43))
         Next
         ' With the placeholder row turned off, the save loops write only real rows and never an
         ' empty trailing one.
@@ -77,7 +78,7 @@ Partial Public Class Hammaddeler
                 End If
                 proCount += 1
             Next
-            DataGridView1.Rows.Add(False, dizi(0), dizi(1), dizi(2), dizi(3), dizi(4), dizi(5), dizi(6), dizi(7), dizi(8), dizi(9), dizi(10), dizi(11), dizi(12), dizi(13), dizi(14), dizi(15), dizi(16), dizi(17), dizi(18), dizi(19), dizi(20), dizi(21), dizi(22), dizi(23), dizi(24), dizi(25), dizi(26), dizi(27), dizi(28), dizi(29), dizi(30), dizi(31), dizi(32), dizi(33), dizi(34), dizi(35), dizi(36), dizi(37), dizi(38), dizi(39), dizi(40), dizi(41), dizi(42), dizi(43), dizi(44), dizi(45), dizi(46), dizi(47), dizi(48), dizi(49), dizi(50), dizi(51), dizi(52))
+            DataGridView1.Rows.Add(False, dizi(0), dizi(1), dizi(2), dizi(3), dizi(4), dizi(5), dizi(6), dizi(7), dizi(8), dizi(9), dizi(10), dizi(11), dizi(12), dizi(13), dizi(14), dizi(15), dizi(16), dizi(17), dizi(18), dizi(19), dizi(20), dizi(21), dizi(22), dizi(23), dizi(24), dizi(25), dizi(26), dizi(27), dizi(28), dizi(29), dizi(30), dizi(31), dizi(32), dizi(33), dizi(34), dizi(35), dizi(36), dizi(37), dizi(38), dizi(39), dizi(40), dizi(41), dizi(42), dizi(43))
         Next
         DataGridView1.AllowUserToAddRows = False
 
@@ -104,7 +105,7 @@ Partial Public Class Hammaddeler
                 End If
                 proCount += 1
             Next
-            DataGridView1.Rows.Add(False, dizi(0), dizi(1), dizi(2), dizi(3), dizi(4), dizi(5), dizi(6), dizi(7), dizi(8), dizi(9), dizi(10), dizi(11), dizi(12), dizi(13), dizi(14), dizi(15), dizi(16), dizi(17), dizi(18), dizi(19), dizi(20), dizi(21), dizi(22), dizi(23), dizi(24), dizi(25), dizi(26), dizi(27), dizi(28), dizi(29), dizi(30), dizi(31), dizi(32), dizi(33), dizi(34), dizi(35), dizi(36), dizi(37), dizi(38), dizi(39), dizi(40), dizi(41), dizi(42), dizi(43), dizi(44), dizi(45), dizi(46), dizi(47), dizi(48), dizi(49), dizi(50), dizi(51), dizi(52))
+            DataGridView1.Rows.Add(False, dizi(0), dizi(1), dizi(2), dizi(3), dizi(4), dizi(5), dizi(6), dizi(7), dizi(8), dizi(9), dizi(10), dizi(11), dizi(12), dizi(13), dizi(14), dizi(15), dizi(16), dizi(17), dizi(18), dizi(19), dizi(20), dizi(21), dizi(22), dizi(23), dizi(24), dizi(25), dizi(26), dizi(27), dizi(28), dizi(29), dizi(30), dizi(31), dizi(32), dizi(33), dizi(34), dizi(35), dizi(36), dizi(37), dizi(38), dizi(39), dizi(40), dizi(41), dizi(42), dizi(43))
         Next
         DataGridView1.AllowUserToAddRows = False
 
@@ -133,7 +134,7 @@ Partial Public Class Hammaddeler
                 End If
                 proCount += 1
             Next
-            DataGridView1.Rows.Add(False, dizi(0), dizi(1), dizi(2), dizi(3), dizi(4), dizi(5), dizi(6), dizi(7), dizi(8), dizi(9), dizi(10), dizi(11), dizi(12), dizi(13), dizi(14), dizi(15), dizi(16), dizi(17), dizi(18), dizi(19), dizi(20), dizi(21), dizi(22), dizi(23), dizi(24), dizi(25), dizi(26), dizi(27), dizi(28), dizi(29), dizi(30), dizi(31), dizi(32), dizi(33), dizi(34), dizi(35), dizi(36), dizi(37), dizi(38), dizi(39), dizi(40), dizi(41), dizi(42), dizi(43), dizi(44), dizi(45), dizi(46), dizi(47), dizi(48), dizi(49), dizi(50), dizi(51), dizi(52))
+            DataGridView1.Rows.Add(False, dizi(0), dizi(1), dizi(2), dizi(3), dizi(4), dizi(5), dizi(6), dizi(7), dizi(8), dizi(9), dizi(10), dizi(11), dizi(12), dizi(13), dizi(14), dizi(15), dizi(16), dizi(17), dizi(18), dizi(19), dizi(20), dizi(21), dizi(22), dizi(23), dizi(24), dizi(25), dizi(26), dizi(27), dizi(28), dizi(29), dizi(30), dizi(31), dizi(32), dizi(33), dizi(34), dizi(35), dizi(36), dizi(37), dizi(38), dizi(39), dizi(40), dizi(41), dizi(42), dizi(43))
         Next
         DataGridView1.AllowUserToAddRows = False
 

@@ -47,7 +47,7 @@ Public Class HammaddelerTests
     End Sub
 
     <Fact>
-    Public Sub Kaydet_tabloyu_kendi_dosyasina_yazar_eskisini_product1_yapar()
+    Public Sub Kaydet_tabloyu_kendi_dosyasina_yazar_eskisini_product1_yapar_ve_tablo_yeniden_acilir()
         Hazirla()
         Dim menuler As ToolStripMenuItem() = {Form1.SağmalDönemToolStripMenuItem, Form1.BesiToolStripMenuItem, Form1.KuruDönemToolStripMenuItem, Form1.DiğerYemlerToolStripMenuItem}
         Dim adlar As String() = {"yem.xml", "yem1.xml", "yem2.xml", "yem3.xml"}
@@ -62,6 +62,7 @@ Public Class HammaddelerTests
             Assert.Equal(Isimler(tablo), satirlar.Select(Function(r) r.Elements("cell").First().Value).ToArray())
             Assert.Equal("Yeni Yem", satirlar.First().Elements("cell").First().Value)
             Assert.Equal(eski, IO.File.ReadAllText(Dosya("product1.xml")))
+            Assert.Equal(Isimler(tablo), Isimler(TabloAc(menuler(i))))
         Next
     End Sub
 
