@@ -12,18 +12,17 @@ Public Class Form12
         Dim kurumade, hamprotein, pdin, pdie, ufl, ufv, nisasta, kalsiyum, fosfor, sodyum As Single
         ' The dry matter limit is always 100, whatever TextBox1 holds.
         kurumade = 100
-        ' Adding a number to text converts the text under the current culture. The default "19"
-        ' gives 20, and "0,88" plus 0.9 gives 1.78 only where the comma is the decimal mark. Empty
-        ' or non-numeric text throws.
-        hamprotein = TextBox2.Text + 1
-        pdin = TextBox3.Text + 50
-        pdie = TextBox4.Text + 50
-        ufl = TextBox5.Text + 0.9
-        ufv = TextBox6.Text + 0.9
-        nisasta = TextBox7.Text + 3
-        kalsiyum = TextBox8.Text + 1
-        fosfor = TextBox9.Text + 0.5
-        sodyum = TextBox10.Text + 0.1
+        ' Val reads a comma or a point as the decimal mark, and empty or non-numeric text as 0.
+        ' The default "19" gives 20, and "0,88" plus 0.9 gives 1.78.
+        hamprotein = Val(TextBox2.Text.Replace(",", ".")) + 1
+        pdin = Val(TextBox3.Text.Replace(",", ".")) + 50
+        pdie = Val(TextBox4.Text.Replace(",", ".")) + 50
+        ufl = Val(TextBox5.Text.Replace(",", ".")) + 0.9
+        ufv = Val(TextBox6.Text.Replace(",", ".")) + 0.9
+        nisasta = Val(TextBox7.Text.Replace(",", ".")) + 3
+        kalsiyum = Val(TextBox8.Text.Replace(",", ".")) + 1
+        fosfor = Val(TextBox9.Text.Replace(",", ".")) + 0.5
+        sodyum = Val(TextBox10.Text.Replace(",", ".")) + 0.1
 
         For Each row As DataGridViewRow In Form1.DataGridView2.Rows
             ' Every grid row needs a value in its first cell, since that value is read with
@@ -34,6 +33,7 @@ Public Class Form12
             If row.Cells(0).Value.ToString().Equals("PDIN") Then Form1.DataGridView2.Rows(row.Index).Cells(1).Value = TextBox3.Text
             If row.Cells(0).Value.ToString().Equals("PDIE") Then Form1.DataGridView2.Rows(row.Index).Cells(1).Value = TextBox4.Text
             If row.Cells(0).Value.ToString().Equals("UFL") Then Form1.DataGridView2.Rows(row.Index).Cells(1).Value = TextBox5.Text
+            If row.Cells(0).Value.ToString().Equals("UFV") Then Form1.DataGridView2.Rows(row.Index).Cells(1).Value = TextBox6.Text
             If row.Cells(0).Value.ToString().Equals("Nişasta") Then Form1.DataGridView2.Rows(row.Index).Cells(1).Value = TextBox7.Text
             If row.Cells(0).Value.ToString().Equals("Kalsiyum") Then Form1.DataGridView2.Rows(row.Index).Cells(1).Value = TextBox8.Text
             If row.Cells(0).Value.ToString().Equals("Fosfor") Then Form1.DataGridView2.Rows(row.Index).Cells(1).Value = TextBox9.Text
@@ -47,6 +47,7 @@ Public Class Form12
             If row.Cells(0).Value.ToString().Equals("PDIN") Then Form1.DataGridView2.Rows(row.Index).Cells(2).Value = pdin
             If row.Cells(0).Value.ToString().Equals("PDIE") Then Form1.DataGridView2.Rows(row.Index).Cells(2).Value = pdie
             If row.Cells(0).Value.ToString().Equals("UFL") Then Form1.DataGridView2.Rows(row.Index).Cells(2).Value = ufl
+            If row.Cells(0).Value.ToString().Equals("UFV") Then Form1.DataGridView2.Rows(row.Index).Cells(2).Value = ufv
             If row.Cells(0).Value.ToString().Equals("Nişasta") Then Form1.DataGridView2.Rows(row.Index).Cells(2).Value = nisasta
             If row.Cells(0).Value.ToString().Equals("Kalsiyum") Then Form1.DataGridView2.Rows(row.Index).Cells(2).Value = kalsiyum
             If row.Cells(0).Value.ToString().Equals("Fosfor") Then Form1.DataGridView2.Rows(row.Index).Cells(2).Value = fosfor

@@ -40,13 +40,19 @@ Public Class RasyonTests
         Assert.Equal(New Object() {"0,88", 1.78F}, {Satir("UFL").Cells(1).Value, Satir("UFL").Cells(2).Value})
         Assert.Equal(New Object() {"0,35", 0.45F}, {Satir("Sodyum").Cells(1).Value, Satir("Sodyum").Cells(2).Value})
         Assert.Equal(New Object() {True, True}, {Satir("PDIN").Cells(5).Value, Satir("PDIN").Cells(6).Value})
-        Assert.Equal(New Object() {Nothing, Nothing, Nothing}, {Satir("UFV").Cells(2).Value, Satir("UFV").Cells(5).Value, Satir("UFV").Cells(6).Value})
+        Assert.Equal(New Object() {"0", 0.9F, True}, {Satir("UFV").Cells(1).Value, Satir("UFV").Cells(2).Value, Satir("UFV").Cells(6).Value})
         Assert.False(kesif.Visible)
 
         kesif.TextBox2.Text = "17"
         Form1.KesifYemBilgileriToolStripMenuItem.PerformClick()
         Assert.True(kesif.Visible)
         Assert.Equal("17", Application.OpenForms.OfType(Of Form12)().Single().TextBox2.Text)
+
+        ' An emptied box counts as 0, and a point is a decimal mark too.
+        kesif.TextBox2.Text = ""
+        kesif.TextBox5.Text = "0.88"
+        kesif.Button1.PerformClick()
+        Assert.Equal(New Object() {1.0F, 1.78F}, {Satir("Ham Protein").Cells(2).Value, Satir("UFL").Cells(2).Value})
     End Sub
 
     <Fact>
