@@ -80,9 +80,11 @@ Public Class Form14
             xmlDoc2.Descendants("yem")(0).AddFirst(xobje)
             If CheckBox1.Checked Then
                 xmlDoc.Save(Application.StartupPath + "\yem.xml")
-            ElseIf CheckBox2.Checked Then
+            End If
+            If CheckBox2.Checked Then
                 xmlDoc1.Save(Application.StartupPath + "\yem1.xml")
-            ElseIf CheckBox3.Checked Then
+            End If
+            If CheckBox3.Checked Then
                 xmlDoc2.Save(Application.StartupPath + "\yem2.xml")
             End If
             MsgBox("Veritabanlarına kaydedildi", MsgBoxStyle.Information, "ZenneDor Mix")

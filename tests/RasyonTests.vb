@@ -67,9 +67,11 @@ Public Class RasyonTests
         Form1.YemOlarakKaydetToolStripMenuItem.PerformClick()
         Dim kaydet As Form14 = Application.OpenForms.OfType(Of Form14)().Single()
         kaydet.CheckBox1.Checked = True
+        kaydet.CheckBox3.Checked = True
         Dim dialoglar As List(Of String) = Yanitla(kaydet.Button1, "Rasyon 1")
         Assert.Equal(2, dialoglar.Count)
         Assert.Equal(oteki, IO.File.ReadAllText(Dosya("yem1.xml")))
+        Assert.Equal("Rasyon 1", XDocument.Load(Dosya("yem2.xml")).Root.Element("row").Element("cell").Value)
 
         Dim tablo As Hammaddeler = TabloAc(Form1.SağmalDönemToolStripMenuItem)
         Assert.Equal({"Rasyon 1", "Arpa", "Mısır"}, Isimler(tablo))
