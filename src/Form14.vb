@@ -16,6 +16,11 @@ Public Class Form14
             Dim ifvarmi As Boolean = xmlDoc.Descendants("yem")(0).ToString.Contains("<cell>" + yeml + "</cell>")
             Dim ifvarmi1 As Boolean = xmlDoc1.Descendants("yem")(0).ToString.Contains("<cell>" + yeml + "</cell>")
             Dim ifvarmi2 As Boolean = xmlDoc2.Descendants("yem")(0).ToString.Contains("<cell>" + yeml + "</cell>")
+            ' A name that a ticked table already holds stops the save, and the form stays open.
+            If (CheckBox1.Checked And ifvarmi) Or (CheckBox2.Checked And ifvarmi1) Or (CheckBox3.Checked And ifvarmi2) Then
+                MsgBox("Bu isimde bir yem zaten var", MsgBoxStyle.Information)
+                Exit Sub
+            End If
 
             Dim alarak As New Dictionary(Of Integer, String)
             Dim ismi As String = Form1.Label29.Text
