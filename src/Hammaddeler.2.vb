@@ -31,9 +31,8 @@ Partial Public Class Hammaddeler
             topted = DataGridView4.Rows(0).Cells(0).Value - DataGridView4.Rows(4).Cells(0).Value
             ' Exactly one branch below sets kopro, dogp, mcp, ka and f10 for the group. The test
             ' is an exact text match, so "01" or " 1" selects nothing. Groups 72, 73, 76, 77, 80,
-            ' 81 and 82, and any text outside 1 to 89, assign nothing. Every parameter then stays
-            ' at its Single default of 0, and the formulas below still run and overwrite rows 8 to
-            ' 12.
+            ' 81 and 82, and any text outside 1 to 89, assign nothing: mcp stays 0, and the line
+            ' after the branches leaves rows 8 to 12 as they are.
             If ComboBox4.Text = "1" Then
                 tool_add = -2.54
                 kopro = 0.15
@@ -631,6 +630,7 @@ Partial Public Class Hammaddeler
                 f10 = 65.9 - 0.919 * (lys - 29.83)
                 '-----------------------------Mo ARPA sekmesi için onemli formüller-------------------------
             End If
+            If mcp = 0 Then Exit Sub
             ' hcp depends on f10 from the branch above, so the group parameters must be set before
             ' this line. Example: f10 = 45.5, kof = 40, xp = 5, ted = 30 and ft = 10 give 45.5 -
             ' 3.94 + 4.16 + 0.745 + 0.66 - 2.44 = 44.685.

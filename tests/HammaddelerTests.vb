@@ -91,7 +91,7 @@ Public Class HammaddelerTests
         tablo.Button2.PerformClick()
         Assert.Equal({"136,70", "104,17", "58,59", "0,80", "0,74"}, Sonuclar(tablo))
 
-        For Each bos As String In {"", "0"}
+        For Each bos As String In {"", "0", "72"}
             Analiz(tablo, bos)
             tablo.DataGridView4.Rows(0).Cells(0).Value = "50"
             tablo.Button2.PerformClick()
