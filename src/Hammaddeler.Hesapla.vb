@@ -5,7 +5,7 @@ Partial Public Class Hammaddeler
     ''' Recomputes rows 8 to 12 of column 0 from the analysis figures in rows 0 to 7 and the
     ''' parameters of the group chosen in ComboBox4.
     ''' </summary>
-    Private Sub Button2_Click_5(sender As Object, e As EventArgs) Handles Button2.Click
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         ' An empty group or "0" leaves the grid untouched. Or evaluates both tests, which does no
         ' harm since neither has side effects.
         If ComboBox4.Text = "" Or ComboBox4.Text = "0" Then
