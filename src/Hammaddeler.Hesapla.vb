@@ -13,10 +13,10 @@ Partial Public Class Hammaddeler
             Dim kopro, hamprotein, hamseluloz, hamyag, dogp, mcp, hamkul, sumgerek, ndf, organikmadde, ka, adf As Single
             Dim syu As Single
             Dim f10 As Single
-            Dim kofonerilen As Single
+            Dim pdia As Single
             Dim x1, x45, sdog, hcp As Single
             Dim hamseluloz_om, hamprotein_om, metab, qm, kl, km, kf, kmf, ufl, ufv, kalan, idf, oran As Single
-            Dim tool_add, kdog, sumprotein, kpro, my_add As Single
+            Dim tool_add, pdimn, pdin, pdie, pdime As Single
             ' Rows 1 to 7 become percentages of row 0, so row 0 must be non-zero. Example: row 1 =
             ' 35 and row 0 = 90 give hamprotein = 38.89. The quotient is narrowed to Single.
             hamprotein = DataGridView4.Rows(1).Cells(0).Value / DataGridView4.Rows(0).Cells(0).Value * 100
@@ -661,35 +661,35 @@ Partial Public Class Hammaddeler
             kalan = 100 - f10
             idf = 0.519 + 0.178 * hamprotein + 0.095 * kalan - 0.036 * adf
             oran = 100 * (hamprotein - idf) / hamprotein
-            ' kdog_adj, kdog and kofonerilen take row 1 as entered, not the hamprotein percentage.
+            ' kdog_adj, pdimn and pdia take row 1 as entered, not the hamprotein percentage.
             Dim kdog_adj As Single = DataGridView4.Rows(1).Cells(0).Value * (1 - dogp / 100)
-            ' With dogp = 0 the bracket is 1 - 1.11 = -0.11, so kdog turns negative, and it goes
+            ' With dogp = 0 the bracket is 1 - 1.11 = -0.11, so pdimn turns negative, and it goes
             ' below zero whenever dogp is under about 9.9. The trailing factors multiply to 4.608.
             ' Example: row 1 = 20 and dogp = 71 give 20 * (1 - 0.3219) * 4.608 ≈ 62.49.
-            kdog = DataGridView4.Rows(1).Cells(0).Value * (1 - 1.11 * (1 - dogp / 100)) * 0.9 * 0.8 * 0.8 * 10
+            pdimn = DataGridView4.Rows(1).Cells(0).Value * (1 - 1.11 * (1 - dogp / 100)) * 0.9 * 0.8 * 0.8 * 10
             ' f10 is applied as a percentage of organikmadde. Example: f10 = 45.5 and organikmadde =
             ' 80 give syu = 36.4.
             syu = f10 * organikmadde / 100
-            ' Row 3 is subtracted as entered. sumgerek can go negative, and my_add then turns
+            ' Row 3 is subtracted as entered. sumgerek can go negative, and pdime then turns
             ' negative with it.
             sumgerek = syu - kdog_adj - DataGridView4.Rows(3).Cells(0).Value
             ' The constant factors multiply to 0.928. Example: sumgerek = 30 and ka = 0.95 give
-            ' my_add ≈ 26.45.
-            my_add = (sumgerek * 0.145 * 0.8 * 0.8) * ka * 10
+            ' pdime ≈ 26.45.
+            pdime = (sumgerek * 0.145 * 0.8 * 0.8) * ka * 10
             ' Example: row 1 = 20, dogp = 71 and mcp = 91 give 20 * 0.3219 * 91 / 10 ≈ 58.59. With
             ' dogp = 100 or mcp = 0 it is 0.
-            kofonerilen = (DataGridView4.Rows(1).Cells(0).Value * (1.11 * (1 - dogp / 100)) * mcp) / 10
-            ' kofonerilen feeds rows 8, 9 and 10 at once, so changing it shifts all three.
-            sumprotein = kofonerilen + kdog
-            kpro = kofonerilen + my_add
+            pdia = (DataGridView4.Rows(1).Cells(0).Value * (1.11 * (1 - dogp / 100)) * mcp) / 10
+            ' pdia feeds rows 8, 9 and 10 at once, so changing it shifts all three.
+            pdin = pdia + pdimn
+            pdie = pdia + pdime
             ' Results go back as text using the current culture's decimal separator, so anything
             ' reading rows 8 to 12 must parse them in that culture. The grid needs at least 13
             ' rows: rows 0 to 7 are inputs and rows 8 to 12 are outputs.
             DataGridView4.Rows(11).Cells(0).Value = ufl.ToString("0.00")
             DataGridView4.Rows(12).Cells(0).Value = ufv.ToString("0.00")
-            DataGridView4.Rows(10).Cells(0).Value = kofonerilen.ToString("0.00")
-            DataGridView4.Rows(8).Cells(0).Value = sumprotein.ToString("0.00")
-            DataGridView4.Rows(9).Cells(0).Value = kpro.ToString("0.00")
+            DataGridView4.Rows(10).Cells(0).Value = pdia.ToString("0.00")
+            DataGridView4.Rows(8).Cells(0).Value = pdin.ToString("0.00")
+            DataGridView4.Rows(9).Cells(0).Value = pdie.ToString("0.00")
             ' Only the five result cells are coloured, and nothing here resets the colour, so they
             ' stay blue after later runs.
             DataGridView4.Rows(8).Cells(0).Style.ForeColor = Color.Blue
