@@ -23,13 +23,13 @@ Public Class Form14
             End If
 
             Dim alarak As New Dictionary(Of Integer, String)
-            Dim ismi As String = Form1.Label29.Text
+            Dim rsd As String = Form1.Label29.Text
             Dim deger As String
-            Dim temerde As Decimal = 0
+            Dim fiyat As Decimal = 0
             Dim nokta As New System.Globalization.CultureInfo("tr-TR", True)
             ' Keeps two decimals of the percentage as a fraction: 123.456 becomes 12345, then
-            ' 1.2345. If parsing fails, temerde stays 0.
-            Decimal.TryParse(Math.Truncate(CDbl(Form1.Label13.Text) * 100) / 10000, temerde)
+            ' 1.2345. If parsing fails, fiyat stays 0.
+            Decimal.TryParse(Math.Truncate(CDbl(Form1.Label13.Text) * 100) / 10000, fiyat)
             Dim sutunindex As Integer = 0
             Dim miktar As Double
             For Each row As DataGridViewRow In Form1.DataGridView2.Rows
@@ -49,7 +49,7 @@ Public Class Form14
             Dim xcellsifir As New XElement("cell", "0")
             Dim xcell15 As New XElement("cell", "15")
             Dim xcellsifir2 As New XElement("cell", "0")
-            Dim xcella As New XElement("cell", temerde.ToString("N2", nokta))
+            Dim xcella As New XElement("cell", fiyat.ToString("N2", nokta))
             xobje.Add(xcellbir)
             xobje.Add(xcellsifir)
             xobje.Add(xcell15)
@@ -64,7 +64,7 @@ Public Class Form14
                 ' Extra cells after columns 12, 27 and 33 fill the fixed slots so the following
                 ' values land in the right positions.
                 If item.Key = 12 Then
-                    xcell = New XElement("cell", ismi)
+                    xcell = New XElement("cell", rsd)
                     xobje.Add(xcell)
                 End If
                 If item.Key = 27 Then
