@@ -44,38 +44,27 @@ Public Class Form14
             ' Cells have to follow column order, so entries are sorted by the column key.
             alarak1 = alarak.OrderBy(Function(entry) entry.Key).ToDictionary(Function(pair) pair.Key, Function(pair) pair.Value)
             Dim xobje As New XElement("row")
-            Dim xcell As XElement
-            Dim xcellbir As New XElement("cell", yeml)
-            Dim xcellsifir As New XElement("cell", "0")
-            Dim xcell15 As New XElement("cell", "15")
-            Dim xcellsifir2 As New XElement("cell", "0")
-            Dim xcella As New XElement("cell", fiyat.ToString("N2", nokta))
-            xobje.Add(xcellbir)
-            xobje.Add(xcellsifir)
-            xobje.Add(xcell15)
-            xobje.Add(xcellsifir2)
-            xobje.Add(xcella)
+            xobje.Add(New XElement("cell", yeml))
+            xobje.Add(New XElement("cell", "0"))
+            xobje.Add(New XElement("cell", "15"))
+            xobje.Add(New XElement("cell", "0"))
+            xobje.Add(New XElement("cell", fiyat.ToString("N2", nokta)))
             For Each item As KeyValuePair(Of Integer, String) In alarak1
                 ' Names not found in the list (-1) get no cell.
                 If item.Key >= 0 Then
-                    xcell = New XElement("cell", item.Value)
-                    xobje.Add(xcell)
+                    xobje.Add(New XElement("cell", item.Value))
                 End If
                 ' Extra cells after columns 12, 27 and 33 fill the fixed slots so the following
                 ' values land in the right positions.
                 If item.Key = 12 Then
-                    xcell = New XElement("cell", rsd)
-                    xobje.Add(xcell)
+                    xobje.Add(New XElement("cell", rsd))
                 End If
                 If item.Key = 27 Then
-                    xcell = New XElement("cell", "Seçtiklerim")
-                    xobje.Add(xcell)
-                    xcell = New XElement("cell", "Kesif")
-                    xobje.Add(xcell)
+                    xobje.Add(New XElement("cell", "Seçtiklerim"))
+                    xobje.Add(New XElement("cell", "Kesif"))
                 End If
                 If item.Key = 33 Then
-                    xcell = New XElement("cell", "")
-                    xobje.Add(xcell)
+                    xobje.Add(New XElement("cell", ""))
                 End If
             Next
             ' LINQ to XML copies an element that already has a parent, so each document gets its
@@ -103,7 +92,6 @@ Public Class Form14
 
 
     Private Function isimdensutunbul(ByVal isim As String) As Integer
-        Dim deger As Integer = 0
         ' The result is the 1-based position of the name in stringarray; for example, "UFL" gives
         ' 11.
         Dim sutunarray() As Integer = {1, 2, 3, 4, 5, 6, 7, 8, 9, 10, 11, 12, 13, 14, 15, 16, 17, 18, 19, 20, 21, 22, 23, 24, 25, 26, 27, 28, 29, 30, 31, 32, 33, 34, 35, 36, 37, 38, 39, 40, 41, 42, 43}
@@ -111,8 +99,7 @@ Public Class Form14
         For Each arraydizi As String In stringarray
             ' Matching ignores case.
             If arraydizi.ToUpper = isim.ToUpper Then
-                deger = sutunarray(Array.IndexOf(stringarray, arraydizi))
-                Return deger
+                Return sutunarray(Array.IndexOf(stringarray, arraydizi))
             End If
         Next
         Return -1
