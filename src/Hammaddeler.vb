@@ -253,14 +253,14 @@ Partial Public Class Hammaddeler
             For Each dgrow As DataGridViewRow In DataGridView1.Rows
                 ' The typed text becomes part of a Like pattern, so *, ? and # in it act as
                 ' wildcards; [ is put in brackets and matched literally.
-                dgrow.Visible = dgrow.Cells(1).Value.ToString.ToLower Like "*" & TextBox1.Text.ToString.ToLower.Replace("[", "[[]") & "*"
+                dgrow.Visible = dgrow.Cells(1).Value.ToString.ToLower Like "*" & TextBox1.Text.ToLower.Replace("[", "[[]") & "*"
             Next
         Else
             For Each dgrow As DataGridViewRow In DataGridView1.Rows
                 ' Column 28 must equal the combo text exactly. Rows that fail this test are hidden
                 ' before the name test runs.
                 dgrow.Visible = dgrow.Cells(28).Value = ComboBox1.Text
-                If dgrow.Visible Then dgrow.Visible = dgrow.Cells(1).Value.ToString.ToLower Like "*" & TextBox1.Text.ToString.ToLower.Replace("[", "[[]") & "*"
+                If dgrow.Visible Then dgrow.Visible = dgrow.Cells(1).Value.ToString.ToLower Like "*" & TextBox1.Text.ToLower.Replace("[", "[[]") & "*"
             Next
         End If
 
