@@ -308,7 +308,6 @@ Partial Public Class Hammaddeler
         hmadde.yeni2 = "0"
         hmadde.yeni3 = "0"
         hmadde.yeni4 = "0"
-        hmadde.yeni4 = "0"
         hmadde.yeni5 = "0"
         hmadde.yeni6 = "0"
         hmadde.yeni7 = "0"
