@@ -56,7 +56,7 @@ Public Class Form12
 
         Next
 
-        For i As Integer = 0 To Form1.DataGridView2.Rows.Count - 1 Step +1
+        For i As Integer = 0 To Form1.DataGridView2.Rows.Count - 1
             ' Rows whose limit is empty or zero stay unmarked, and marks set earlier are never
             ' cleared here.
             If Form1.DataGridView2.Rows(i).Cells(2).Value <> 0 Then
