@@ -96,14 +96,14 @@ Partial Class Hammaddeler
         Me.Button3 = New System.Windows.Forms.Button()
         Me.Button4 = New System.Windows.Forms.Button()
         Me.Button5 = New System.Windows.Forms.Button()
-        Me.Form2BindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.HammaddelerBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.Component11 = New PeldaRa.Component1(Me.components)
         CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.ContextMenuStrip1.SuspendLayout()
         CType(Me.DataGridView2, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.DataGridView3, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.DataGridView4, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.Form2BindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.HammaddelerBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
         'DataGridView1
@@ -827,9 +827,9 @@ Partial Class Hammaddeler
         Me.Button5.TextImageRelation = System.Windows.Forms.TextImageRelation.TextBeforeImage
         Me.Button5.UseVisualStyleBackColor = True
         '
-        'Form2BindingSource
+        'HammaddelerBindingSource
         '
-        Me.Form2BindingSource.DataSource = GetType(PeldaRa.Hammaddeler)
+        Me.HammaddelerBindingSource.DataSource = GetType(PeldaRa.Hammaddeler)
         '
         'Hammaddeler
         '
@@ -866,7 +866,7 @@ Partial Class Hammaddeler
         CType(Me.DataGridView2, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DataGridView3, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DataGridView4, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.Form2BindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.HammaddelerBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
@@ -937,6 +937,6 @@ Partial Class Hammaddeler
     Friend WithEvents Button3 As System.Windows.Forms.Button
     Friend WithEvents Button4 As System.Windows.Forms.Button
     Friend WithEvents Button5 As System.Windows.Forms.Button
-    Friend WithEvents Form2BindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents HammaddelerBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents Component11 As PeldaRa.Component1
 End Class
